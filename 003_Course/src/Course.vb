@@ -37,7 +37,7 @@ Public Class Lesson
     End Sub
 
     Public Function getSequence(ByVal position As Integer) As String
-        If (position >= sequencesTotal Or position < 0) Then
+        If (position > sequencesTotal Or position < 1) Then
             Return Nothing
         End If
         Return sequences(position)

@@ -135,7 +135,7 @@ Public Class TypingField
                 Me.positionAttr -= 1
                 RaiseEvent onPress(e, Me.lessonAttr.getSequence(Me.sequencePositionAttr), Me.positionAttr - 1)
                 rightPressColorize(Me.positionAttr)
-            Else
+            ElseIf e.KeyChar <> ChrW(8) Then
                 ' onPress reports the 0-based index of the character expected after this press. At
                 ' the last character it points to index 0 of the next sequence. After the last
                 ' sequence it is not raised.

@@ -74,7 +74,7 @@ Public Class TypingFinger
                 Me.typingFinger = Finger.MIDDLE
             ElseIf "ًٍْصسء".Contains(key) Then
                 Me.typingFinger = Finger.RING
-            ElseIf "َِّضشئ".Contains(key) Or key = "Enter" Or key = "RightCtrl" Or key = "RightSift" Or key = "Backspace" Then
+            ElseIf "َِّضشئ".Contains(key) Or key = "Enter" Or key = "RightCtrl" Or key = "RightShift" Or key = "Backspace" Then
                 Me.typingFinger = Finger.BABY
             Else
                 Me.typingFinger = Finger.NONE
