@@ -49,17 +49,17 @@ Namespace KeyboardKey
         End Property
 
         Public Sub setKeyFocus()
-            keyStatusAttr = Global.KeyboardKey.KeyStatus.focusKey
+            keyStatusAttr = KeyStatus.focusKey
             showPicture()
         End Sub
 
         Public Sub setKeyPress()
-            keyStatusAttr = Global.KeyboardKey.KeyStatus.finishPress
+            keyStatusAttr = KeyStatus.finishPress
             showPicture()
         End Sub
 
         Public Sub setKeyUp()
-            keyStatusAttr = Global.KeyboardKey.KeyStatus.keyUp
+            keyStatusAttr = KeyStatus.keyUp
             showPicture()
         End Sub
 
@@ -69,9 +69,9 @@ Namespace KeyboardKey
         ''' </summary>
         Private Sub showPicture()
             Dim prefix As String = "key"
-            If keyStatusAttr = Global.KeyboardKey.KeyStatus.focusKey Then
+            If keyStatusAttr = KeyStatus.focusKey Then
                 prefix = "keyFocus"
-            ElseIf keyStatusAttr = Global.KeyboardKey.KeyStatus.finishPress Then
+            ElseIf keyStatusAttr = KeyStatus.finishPress Then
                 prefix = "keyPressed"
             End If
             Dim picture As Object = My.Resources.keys.ResourceManager.GetObject(prefix & keyAttr)
