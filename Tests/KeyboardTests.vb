@@ -40,6 +40,10 @@ Public Class KeyboardTests
         Assert.Equal({"1", "LeftShift"}, focused())
         Assert.Equal(KeyStatus.keyUp, keyOf("0").keyStatus)
         Assert.Equal(restColour, colourAt(keyOf("RightShift").BackgroundImage, 2, 2))
+
+        ' The key of this character comes before RightShift among the keyboard's controls.
+        board.setFocusKey("ـ")
+        Assert.Equal({"RightShift", "ت"}, focused())
     End Sub
 
     <Fact>

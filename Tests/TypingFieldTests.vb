@@ -123,6 +123,18 @@ Public Class TypingFieldTests
     End Sub
 
     <Fact>
+    Public Sub AKeyBeforeTheLastReleaseFinishesTheSequenceAndIsCheckedInTheNext()
+        typeText(input, "ب")
+        send(input, &H102, AscW("ت"c))
+        send(input, &H102, AscW("x"c))
+        Assert.Equal("press سلم 1", only("press").Last())
+        typeText(input, "لم")
+
+        Assert.Equal({"sequence بت 0", "sequence سلم 1"}, only("sequence"))
+        Assert.Equal({"wrong x"}, only("wrong"))
+    End Sub
+
+    <Fact>
     Public Sub KeysAfterTheLessonAreIgnoredUntilStartLesson()
         typeText(input, "بتسلمك")
         events.Clear()

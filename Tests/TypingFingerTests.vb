@@ -40,12 +40,12 @@ Public Class TypingFingerTests
     <InlineData(Hand.LEFT, "ي", "middle")>
     <InlineData(Hand.LEFT, "س", "ring")>
     <InlineData(Hand.LEFT, "ش", "baby")>
-    <InlineData(Hand.LEFT, "RightShift", "baby")>
+    <InlineData(Hand.LEFT, "LeftShift", "baby")>
     <InlineData(Hand.LEFT, "ت", "hand")>
     <InlineData(Hand.RIGHT, "ت", "index")>
     <InlineData(Hand.RIGHT, "ن", "middle")>
     <InlineData(Hand.RIGHT, "م", "ring")>
-    <InlineData(Hand.RIGHT, "LeftShift", "baby")>
+    <InlineData(Hand.RIGHT, "RightShift", "baby")>
     <InlineData(Hand.RIGHT, " ", "thumb")>
     <InlineData(Hand.RIGHT, "ب", "hand")>
     Public Sub EachListOfEachHandPicksItsFinger(ByVal hand As Hand, ByVal key As String, ByVal name As String)

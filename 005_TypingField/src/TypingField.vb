@@ -12,6 +12,7 @@ Public Class TypingField
     Private accuracyAttr As Integer
     Private language As InputLanguage
     Private keyIsDown As Boolean = False
+    Private keyDownCode As Keys = Keys.None
     Private unauthorizedCharacters As Integer() = {9, 34, 34, 45, 35, 36, 13}
     Private doubleCharacters As Char() = New Char() {"ل"c}
     Private testModeAttr As Boolean
@@ -122,9 +123,12 @@ Public Class TypingField
     End Function
 
     Private Sub input_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles input.KeyDown
+        ' A key that comes down again before its own release is an auto-repeat.
+        Me.keyIsDown = (e.KeyCode = Me.keyDownCode)
         If Me.unauthorizedCharacter(e.KeyCode) Or Me.keyIsDown Then
             e.SuppressKeyPress = True
         End If
+        Me.keyDownCode = e.KeyCode
     End Sub
 
     Private Sub input_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles input.KeyPress
@@ -136,6 +140,11 @@ Public Class TypingField
                 RaiseEvent onPress(e, Me.lessonAttr.getSequence(Me.sequencePositionAttr), Me.positionAttr - 1)
                 rightPressColorize(Me.positionAttr)
             ElseIf e.KeyChar <> ChrW(8) Then
+                ' A key that arrives past the end runs the release logic directly, so the sequence
+                ' still completes and the key counts as the first character of the next one.
+                If Me.positionAttr > Me.lessonAttr.getSequence(Me.sequencePositionAttr).Length() Then
+                    input_KeyUp(input, New KeyEventArgs(CType(AscW(e.KeyChar), Keys)))
+                End If
                 ' onPress reports the 0-based index of the character expected after this press. At
                 ' the last character it points to index 0 of the next sequence. After the last
                 ' sequence it is not raised.
@@ -144,11 +153,8 @@ Public Class TypingField
                 ElseIf Me.sequencePositionAttr < Me.lessonAttr.Length Then
                     RaiseEvent onPress(e, Me.lessonAttr.getSequence(Me.sequencePositionAttr + 1), 0)
                 End If
-                ' A key that arrives past the end runs the release logic directly, so the sequence
-                ' still completes.
-                If Me.positionAttr > Me.lessonAttr.getSequence(Me.sequencePositionAttr).Length() Then
-                    input_KeyUp(input, New KeyEventArgs(CType(AscW(e.KeyChar), Keys)))
-                Else
+                ' Once the lesson is over, the key is not checked.
+                If Not Me.lessonCompletedAttr Then
                     If e.KeyChar = Me.lessonAttr.getSequence(Me.sequencePositionAttr)(Me.positionAttr - 1) Then
                         RaiseEvent onRightPress(e)
                     Else
@@ -167,6 +173,9 @@ Public Class TypingField
     End Sub
 
     Private Sub input_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles input.KeyUp
+        If e.KeyCode = Me.keyDownCode Then
+            Me.keyDownCode = Keys.None
+        End If
         If Not Me.lessonCompletedAttr Then
             RaiseEvent onRelease(e)
             ' A sequence ends once the position passes its length. For "abc" (length 3), the three

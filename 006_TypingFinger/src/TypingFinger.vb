@@ -1,6 +1,6 @@
 Public Class TypingFinger
     ''' <summary>
-    ''' Starts at 0, which is Hand.NONE, so the first LEFT assignment always flips.
+    ''' Starts at 0, which is Hand.NONE.
     ''' </summary>
     Private typingHandAttr As Integer
     Private typingFingerAttr As Integer
@@ -30,9 +30,8 @@ Public Class TypingFinger
                 image.Image = ImageList.Images.Item("blank.png")
             Else
                 image.Image = ImageList.Images.Item("RightHand.png")
-                ' A left hand is shown by mirroring the right-hand picture. The flip is skipped
-                ' when the hand was already LEFT.
-                If value = Hand.LEFT And typingHandAttr <> Hand.LEFT Then
+                ' A left hand is shown by mirroring the right-hand picture.
+                If value = Hand.LEFT Then
                     image.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
                 End If
             End If
@@ -74,7 +73,7 @@ Public Class TypingFinger
                 Me.typingFinger = Finger.MIDDLE
             ElseIf "ًٍْصسء".Contains(key) Then
                 Me.typingFinger = Finger.RING
-            ElseIf "َِّضشئ".Contains(key) Or key = "Enter" Or key = "RightCtrl" Or key = "RightShift" Or key = "Backspace" Then
+            ElseIf "َِّضشئ".Contains(key) Or key = "Tab" Or key = "CapsLock" Or key = "LeftShift" Or key = "LeftCtrl" Then
                 Me.typingFinger = Finger.BABY
             Else
                 Me.typingFinger = Finger.NONE
@@ -86,7 +85,7 @@ Public Class TypingFinger
                 Me.typingFinger = Finger.MIDDLE
             ElseIf "خمز/.".Contains(key) Then
                 Me.typingFinger = Finger.RING
-            ElseIf "طجدحكظ؛:؟".Contains(key) Or key = "Tab" Or key = "CapsLock" Or key = "LeftShift" Or key = "LeftCtrl" Then
+            ElseIf "طجدحكظ؛:؟".Contains(key) Or key = "Enter" Or key = "RightCtrl" Or key = "RightShift" Or key = "Backspace" Then
                 Me.typingFinger = Finger.BABY
             ElseIf key = "Space" Or key = " " Then
                 Me.typingFinger = Finger.THUMB
