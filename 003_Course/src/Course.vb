@@ -78,7 +78,7 @@ Public Class Lessons
 
     Public Sub loadLessonsFromFile()
         Dim xmlDoc As XmlDocument
-        Dim root, element, tempEl As XmlElement
+        Dim root, lessonElement, sequenceElement As XmlElement
         Dim newLesson As Lesson
 
         Try
@@ -88,18 +88,18 @@ Public Class Lessons
             xmlDoc.Load(xmlFileName)
             root = xmlDoc.DocumentElement
 
-            For Each element In root.ChildNodes
-                newLesson = New Lesson(element.GetAttributeNode("id").InnerText)
+            For Each lessonElement In root.ChildNodes
+                newLesson = New Lesson(lessonElement.GetAttributeNode("id").InnerText)
 
-                For Each tempEl In element.ChildNodes
-                    newLesson.addSequence(tempEl.InnerText)
+                For Each sequenceElement In lessonElement.ChildNodes
+                    newLesson.addSequence(sequenceElement.InnerText)
                 Next
 
                 ' Only XmlException is caught, so a missing file propagates. Lessons added
                 ' before a failure stay loaded.
                 addLesson(newLesson)
             Next
-        Catch e As Xml.XmlException
+        Catch e As XmlException
             MsgBox("Exception lors du chargement du fichier xml des lessons")
         End Try
 
