@@ -11,8 +11,8 @@ Public Class LessonInfo
 
     Private keyPerMinuteAttr As Integer
 
-    Public Sub New(ByRef l As Course.Lesson, ByVal accuracyValue As Integer, ByVal kpm As Integer)
-        lessonAttr = l
+    Public Sub New(ByRef lesson As Course.Lesson, ByVal accuracyValue As Integer, ByVal kpm As Integer)
+        lessonAttr = lesson
         accuracyAttr = accuracyValue
         keyPerMinuteAttr = kpm
     End Sub
@@ -51,9 +51,9 @@ Public Class LessonInfo
     End Property
 
 
-    Public Sub setLesson(ByRef l As Course.Lesson)
+    Public Sub setLesson(ByRef lesson As Course.Lesson)
 
-        lessonAttr = l
+        lessonAttr = lesson
 
     End Sub
 

@@ -85,12 +85,12 @@ Public Class User
     End Sub
 
 
-    Public Sub addLessonInfo(ByVal li As LessonInfo)
+    Public Sub addLessonInfo(ByVal lessonInfo As LessonInfo)
 
         userLessonsTotal += 1
         ' Grows by one slot per call and keeps the earlier entries.
         ReDim Preserve userLessonsInfo(userLessonsTotal)
-        userLessonsInfo(userLessonsTotal) = li
+        userLessonsInfo(userLessonsTotal) = lessonInfo
 
     End Sub
 
@@ -112,8 +112,6 @@ Public Class User
     ''' </summary>
     Public Function getLessonInfoByLesson(ByVal identifier As String) As LessonInfo
 
-        Dim lessonInfo As LessonInfo = Nothing
-
         For index = 1 To userLessonsTotal
 
             If userLessonsInfo(index).getLesson.Identifier = identifier Then
@@ -122,7 +120,7 @@ Public Class User
 
         Next index
 
-        Return lessonInfo
+        Return Nothing
 
     End Function
 

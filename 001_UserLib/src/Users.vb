@@ -6,7 +6,7 @@ Public Class Users
     ''' <summary>
     ''' Indexed from 1, like the lesson list in User. Slot 0 stays Nothing.
     ''' </summary>
-    Private users() As User
+    Private userItems() As User
     Private usersTotal As Integer
 
     Public Sub New(ByVal fileName As String)
@@ -54,7 +54,6 @@ Public Class Users
             Dim lessonElementNode As XmlElement
             Dim accuracy As Integer
             Dim keyPerMinute As Integer
-            Dim rootXml As XmlElement
 
             Dim user As User
             Dim userLesson As Course.Lesson
@@ -65,9 +64,8 @@ Public Class Users
             doc.Load(xmlFileName)
             rootNode = doc.DocumentElement
 
-            For Each rootXml In rootNode.ChildNodes
+            For Each userElementNode In rootNode.ChildNodes
 
-                userElementNode = rootXml
                 user = New User(userElementNode.GetAttributeNode("id").InnerText)
 
                 ' Any value other than "On" turns sound off.
@@ -91,7 +89,7 @@ Public Class Users
 
                 addUser(user)
 
-            Next rootXml
+            Next userElementNode
 
         Catch ex As XmlException
             MsgBox("Exception lors du chargement du fichier xml des Utilisateurs")
@@ -110,9 +108,9 @@ Public Class Users
             Dim doc As XmlDocument
             Dim rootNode As XmlElement
             Dim userElementNode As XmlElement
-            Dim lessonNodeElementNode As XmlElement
-            Dim AccuracyElementNode As XmlElement
-            Dim KeyPerMinuteElementNode As XmlElement
+            Dim lessonElementNode As XmlElement
+            Dim accuracyElementNode As XmlElement
+            Dim keyPerMinuteElementNode As XmlElement
 
             doc = New XmlDocument
 
@@ -121,28 +119,28 @@ Public Class Users
             For userIndex As Integer = 1 To usersTotal
 
                 userElementNode = doc.CreateElement("user")
-                userElementNode.SetAttribute("id", users(userIndex).identifier)
+                userElementNode.SetAttribute("id", userItems(userIndex).identifier)
 
-                If users(userIndex).soundOn Then
+                If userItems(userIndex).soundOn Then
                     userElementNode.SetAttribute("sound", "On")
                 Else
                     userElementNode.SetAttribute("sound", "Off")
                 End If
 
-                For lessonIndex As Integer = 1 To users(userIndex).lessonsLength
+                For lessonIndex As Integer = 1 To userItems(userIndex).lessonsLength
 
-                    lessonNodeElementNode = doc.CreateElement("Lesson")
-                    lessonNodeElementNode.SetAttribute("id", users(userIndex).getLessonInfoByIndex(lessonIndex).getLesson().Identifier)
+                    lessonElementNode = doc.CreateElement("Lesson")
+                    lessonElementNode.SetAttribute("id", userItems(userIndex).getLessonInfoByIndex(lessonIndex).getLesson().Identifier)
 
-                    AccuracyElementNode = doc.CreateElement("Accuracy")
-                    AccuracyElementNode.InnerText = CStr(users(userIndex).getLessonInfoByIndex(lessonIndex).accuracy)
-                    KeyPerMinuteElementNode = doc.CreateElement("KeyPerMinute")
-                    KeyPerMinuteElementNode.InnerText = CStr(users(userIndex).getLessonInfoByIndex(lessonIndex).keyPerMinute)
+                    accuracyElementNode = doc.CreateElement("Accuracy")
+                    accuracyElementNode.InnerText = CStr(userItems(userIndex).getLessonInfoByIndex(lessonIndex).accuracy)
+                    keyPerMinuteElementNode = doc.CreateElement("KeyPerMinute")
+                    keyPerMinuteElementNode.InnerText = CStr(userItems(userIndex).getLessonInfoByIndex(lessonIndex).keyPerMinute)
 
-                    lessonNodeElementNode.AppendChild(AccuracyElementNode)
-                    lessonNodeElementNode.AppendChild(KeyPerMinuteElementNode)
+                    lessonElementNode.AppendChild(accuracyElementNode)
+                    lessonElementNode.AppendChild(keyPerMinuteElementNode)
 
-                    userElementNode.AppendChild(lessonNodeElementNode)
+                    userElementNode.AppendChild(lessonElementNode)
 
                 Next lessonIndex
 
@@ -162,8 +160,8 @@ Public Class Users
     Public Sub addUser(ByVal user As User)
 
         usersTotal += 1
-        ReDim Preserve users(usersTotal)
-        users(usersTotal) = user
+        ReDim Preserve userItems(usersTotal)
+        userItems(usersTotal) = user
 
     End Sub
 
@@ -173,7 +171,7 @@ Public Class Users
             Return Nothing
         End If
 
-        Return users(index)
+        Return userItems(index)
 
     End Function
 
@@ -186,8 +184,8 @@ Public Class Users
         Dim user As User = Nothing
 
         For index = 1 To usersTotal
-            If users(index).identifier = id Then
-                user = users(index)
+            If userItems(index).identifier = id Then
+                user = userItems(index)
             End If
         Next index
 
@@ -207,16 +205,16 @@ Public Class Users
 
         ' Cannot run past the end, because the check above proved a match exists.
         Dim index As Integer = 1
-        While users(index).identifier <> id
+        While userItems(index).identifier <> id
             index += 1
         End While
 
         For userIndex = index To usersTotal - 1
-            users(userIndex) = users(userIndex + 1)
+            userItems(userIndex) = userItems(userIndex + 1)
         Next userIndex
 
         usersTotal -= 1
-        ReDim Preserve users(usersTotal)
+        ReDim Preserve userItems(usersTotal)
 
         Return True
 
