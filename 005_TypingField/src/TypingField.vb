@@ -13,7 +13,7 @@ Public Class TypingField
     Private language As InputLanguage
     Private keyIsDown As Boolean = False
     Private keyDownCode As Keys = Keys.None
-    Private unauthorizedCharacters As Integer() = {9, 34, 34, 45, 35, 36, 13}
+    Private unauthorizedCharacters As Integer() = {Keys.Tab, Keys.PageDown, Keys.PageDown, Keys.Insert, Keys.End, Keys.Home, Keys.Enter}
     Private doubleCharacters As Char() = New Char() {"ل"c}
     Private testModeAttr As Boolean
 
@@ -71,7 +71,7 @@ Public Class TypingField
         End Set
     End Property
 
-    WriteOnly Property lesson() As lesson
+    WriteOnly Property lesson() As Lesson
         Set(ByVal value As Lesson)
             Me.lessonAttr = value
             ' Assigning a lesson starts it immediately.
@@ -135,11 +135,11 @@ Public Class TypingField
         If Not Me.lessonCompletedAttr Then
             ' Backspace only steps back one place and turns that character black again. The error
             ' count is not reduced, so every wrong press stays counted.
-            If e.KeyChar = ChrW(8) And Me.positionAttr > 1 Then
+            If e.KeyChar = ControlChars.Back And Me.positionAttr > 1 Then
                 Me.positionAttr -= 1
                 RaiseEvent onPress(e, Me.lessonAttr.getSequence(Me.sequencePositionAttr), Me.positionAttr - 1)
                 rightPressColorize(Me.positionAttr)
-            ElseIf e.KeyChar <> ChrW(8) Then
+            ElseIf e.KeyChar <> ControlChars.Back Then
                 ' A key that arrives past the end runs the release logic directly, so the sequence
                 ' still completes and the key counts as the first character of the next one.
                 If Me.positionAttr > Me.lessonAttr.getSequence(Me.sequencePositionAttr).Length() Then
@@ -217,7 +217,7 @@ Public Class TypingField
     ''' <summary>
     ''' Focus goes to the input box, not to the control itself.
     ''' </summary>
-    Public Function Focus() As Boolean
+    Public Shadows Function Focus() As Boolean
         Return Me.input.Focus()
     End Function
 
