@@ -2,8 +2,8 @@ Public Class TypingFinger
     ''' <summary>
     ''' Starts at 0, which is Hand.NONE.
     ''' </summary>
-    Private typingHandAttr As Integer
-    Private typingFingerAttr As Integer
+    Private typingHandAttr As Hand
+    Private typingFingerAttr As Finger
 
     Public Sub New()
         ' This call is required by the designer.
@@ -40,8 +40,8 @@ Public Class TypingFinger
     End Property
 
     Public WriteOnly Property typingFinger() As Finger
-        Set(ByVal whichFing As Finger)
-            typingFingerAttr = whichFing 'on change the image switch the image
+        Set(ByVal whichFinger As Finger)
+            typingFingerAttr = whichFinger 'on change the image switch the image
             Select Case typingFingerAttr
                 Case Finger.THUMB
                     image.Image = ImageList.Images.Item("RightThumb.png")
